@@ -446,6 +446,4 @@ Partial Public Class FrmMain
         AboutBox.ShowDialog()
     End Sub
 
-    Public Delegate Sub TestStartRun()
-
 End Class
