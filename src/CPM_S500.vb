@@ -12,27 +12,27 @@ Public Class CPM_S500
     ''' <summary>
     ''' Every native call takes the port string, so one library can serve several meters at once.
     ''' </summary>
-    Private Declare Function openMonitor Lib "S500API_NEO.dll" (ByRef szPort As String) As Integer
-    Private Declare Function closeMonitor Lib "S500API_NEO.dll" (ByRef szPort As String) As Integer
-    Private Declare Function getSerial Lib "S500API_NEO.dll" (ByRef szPort As String, ByRef szSN As String, ByVal iSize As Integer) As Integer
-    Private Declare Function getPower Lib "S500API_NEO.dll" (ByRef szPort As String) As Double
-    Private Declare Function isOpen Lib "S500API_NEO.dll" (ByRef szPort As String) As Integer
-    Private Declare Function flush Lib "S500API_NEO.dll" (ByRef szPort As String) As Integer
-    Private Declare Function setWavelength Lib "S500API_NEO.dll" (ByRef szPort As String, ByVal iWaveLen As Integer) As Integer
-    Private Declare Function getWavelength Lib "S500API_NEO.dll" (ByRef szPort As String) As Integer
-    Private Declare Function getChannel Lib "S500API_NEO.dll" (ByRef szPort As String) As Integer
-    Private Declare Function getSampleRate Lib "S500API_NEO.dll" (ByRef szPort As String) As Integer
-    Private Declare Function setSampleRate Lib "S500API_NEO.dll" (ByRef szPort As String, ByVal chRate As Char) As Integer
-    Private Declare Function getMode Lib "S500API_NEO.dll" (ByRef szPort As String) As Integer
-    Private Declare Function setMode Lib "S500API_NEO.dll" (ByRef szPort As String, ByVal chMode As Char) As Integer
-    Private Declare Function getPolarization Lib "S500API_NEO.dll" (ByRef szPort As String) As Integer
-    Private Declare Function setPolarization Lib "S500API_NEO.dll" (ByRef szPort As String, ByVal iPol As Integer) As Integer
-    Private Declare Function getBatteryPower Lib "S500API_NEO.dll" (ByRef szPort As String) As Integer
-    Private Declare Function setLicenseFilePath Lib "S500API_NEO.dll" (ByRef szPort As String, ByRef szPath As String) As Integer
-    Private Declare Function getModel Lib "S500API_NEO.dll" (ByRef szPort As String, ByRef szModel As String, ByVal iSize As Integer) As Integer
-    Private Declare Function getRevInfo Lib "S500API_NEO.dll" (ByRef szPort As String, ByRef szRevInfo As String, ByVal iSize As Integer) As Integer
-    Private Declare Function getLastError Lib "S500API_NEO.dll" (ByRef szPort As String, ByRef szErrorInfo As String, ByVal iSize As Integer) As Integer
-    Private Declare Function isLicensed Lib "S500API_NEO.dll" (ByRef szPort As String) As Integer
+    Private Declare Function openMonitor Lib "S500API_NEO.dll" (ByVal szPort As String) As Integer
+    Private Declare Function closeMonitor Lib "S500API_NEO.dll" (ByVal szPort As String) As Integer
+    Private Declare Function getSerial Lib "S500API_NEO.dll" (ByVal szPort As String, ByVal szSN As String, ByVal iSize As Integer) As Integer
+    Private Declare Function getPower Lib "S500API_NEO.dll" (ByVal szPort As String) As Double
+    Private Declare Function isOpen Lib "S500API_NEO.dll" (ByVal szPort As String) As Integer
+    Private Declare Function flush Lib "S500API_NEO.dll" (ByVal szPort As String) As Integer
+    Private Declare Function setWavelength Lib "S500API_NEO.dll" (ByVal szPort As String, ByVal iWaveLen As Integer) As Integer
+    Private Declare Function getWavelength Lib "S500API_NEO.dll" (ByVal szPort As String) As Integer
+    Private Declare Function getChannel Lib "S500API_NEO.dll" (ByVal szPort As String) As Integer
+    Private Declare Function getSampleRate Lib "S500API_NEO.dll" (ByVal szPort As String) As Integer
+    Private Declare Function setSampleRate Lib "S500API_NEO.dll" (ByVal szPort As String, ByVal chRate As Char) As Integer
+    Private Declare Function getMode Lib "S500API_NEO.dll" (ByVal szPort As String) As Integer
+    Private Declare Function setMode Lib "S500API_NEO.dll" (ByVal szPort As String, ByVal chMode As Char) As Integer
+    Private Declare Function getPolarization Lib "S500API_NEO.dll" (ByVal szPort As String) As Integer
+    Private Declare Function setPolarization Lib "S500API_NEO.dll" (ByVal szPort As String, ByVal iPol As Integer) As Integer
+    Private Declare Function getBatteryPower Lib "S500API_NEO.dll" (ByVal szPort As String) As Integer
+    Private Declare Function setLicenseFilePath Lib "S500API_NEO.dll" (ByVal szPort As String, ByVal szPath As String) As Integer
+    Private Declare Function getModel Lib "S500API_NEO.dll" (ByVal szPort As String, ByVal szModel As String, ByVal iSize As Integer) As Integer
+    Private Declare Function getRevInfo Lib "S500API_NEO.dll" (ByVal szPort As String, ByVal szRevInfo As String, ByVal iSize As Integer) As Integer
+    Private Declare Function getLastError Lib "S500API_NEO.dll" (ByVal szPort As String, ByVal szErrorInfo As String, ByVal iSize As Integer) As Integer
+    Private Declare Function isLicensed Lib "S500API_NEO.dll" (ByVal szPort As String) As Integer
 
 
     Function Open() As Boolean
