@@ -6,10 +6,15 @@ Imports System.Reflection
 ''' </summary>
 Module Kit
 
-    Function OpenMain(ParamArray meters() As String) As TelteZa.FrmMain
+    ''' <summary>Points the stand-in at a new meters file of these lines.</summary>
+    Sub UseMeters(ByVal meters() As String)
         Dim file As String = Path.GetTempFileName()
         IO.File.WriteAllLines(file, meters)
         Environment.SetEnvironmentVariable("S500_METERS", file)
+    End Sub
+
+    Function OpenMain(ParamArray meters() As String) As TelteZa.FrmMain
+        UseMeters(meters)
         Dim f As New TelteZa.FrmMain()
         f.Show()
         Return f

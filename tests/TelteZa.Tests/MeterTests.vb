@@ -17,6 +17,13 @@ Public Class MeterTests
         Return PmList(f).Cast(Of stPowerMonitor).Single(Function(pm) pm.nTag = channel)
     End Function
 
+    ''' <summary>Opens the window and puts the licensed meter S5A10001 (COM3) on channel 1.</summary>
+    Private Sub OpenWithMeterOnChannel1()
+        f = OpenMain(meters)
+        AddLicensed(f, "COM3", "S5A10001", 1)
+        f.CbSN1.SelectedIndex = 1
+    End Sub
+
     <Fact>
     Public Sub FindMetersListsUnlicensedMetersOnUsbPortsOnly()
         f = OpenMain(meters)
@@ -32,9 +39,7 @@ Public Class MeterTests
 
     <Fact>
     Public Sub ChoosingASerialPutsTheMeterOnTheChannelAndBlankFreesIt()
-        f = OpenMain(meters)
-        AddLicensed(f, "COM3", "S5A10001", 1)
-        f.CbSN1.SelectedIndex = 1
+        OpenWithMeterOnChannel1()
         Assert.Equal({"1310", "1480", "1550"}, f.CbWL1.Items.Cast(Of String))
         Assert.Equal("1550", f.CbWL1.Text)
         Assert.True(Record(1).isUse)
@@ -46,9 +51,7 @@ Public Class MeterTests
 
     <Fact>
     Public Sub ChoosingAWavelengthSetsItOnTheMeter()
-        f = OpenMain(meters)
-        AddLicensed(f, "COM3", "S5A10001", 1)
-        f.CbSN1.SelectedIndex = 1
+        OpenWithMeterOnChannel1()
         f.CbWL1.SelectedItem = "1310"
         Assert.Equal(1310, New CPM_S500("COM3").GetWavelen())
         Assert.Equal("1310", Record(1).sWaveLen)
@@ -56,10 +59,8 @@ Public Class MeterTests
 
     <Fact>
     Public Sub SamplingShowsEachChannelsPowerUntilStopped()
-        f = OpenMain(meters)
-        AddLicensed(f, "COM3", "S5A10001", 1)
+        OpenWithMeterOnChannel1()
         AddLicensed(f, "COM4", "S5A10002", 2)
-        f.CbSN1.SelectedIndex = 1
         f.CbSN2.SelectedIndex = 1
         Assert.True(PumpUntil(Function() f.TxtPo1.Text <> "" And f.TxtPo2.Text <> ""))
         Assert.Equal("-3.14", f.TxtPo1.Text)
@@ -76,9 +77,7 @@ Public Class MeterTests
     Public Sub LogDataAppendsReadingsOnlyOnceAFileIsSet()
         Dim log As String = Path.Combine(Path.GetTempPath(), "s500-test.log")
         File.Delete(log)
-        f = OpenMain(meters)
-        AddLicensed(f, "COM3", "S5A10001", 1)
-        f.CbSN1.SelectedIndex = 1
+        OpenWithMeterOnChannel1()
         Answering(Sub() f.CkLog.Checked = True, f.SaveFileDialog1)
         Assert.True(PumpUntil(Function() f.TxtPo1.Text <> ""))
         Pump(1200)
@@ -95,8 +94,7 @@ Public Class MeterTests
 
     <Fact>
     Public Sub MeterQueriesGoThroughTheLibrary()
-        Environment.SetEnvironmentVariable("S500_METERS", Path.GetTempFileName())
-        File.WriteAllLines(Environment.GetEnvironmentVariable("S500_METERS"), meters)
+        UseMeters(meters)
         Dim pm As New CPM_S500("COM3")
         Dim sn As String = "", model As String = "", rev As String = "", err As String = ""
         Assert.True(pm.Open())
