@@ -72,8 +72,9 @@ Public Class CPM_S500
         Dim strVal As String = New String(ControlChars.NullChar, 255)
         Dim iLen As Integer
         ' The buffer is pre-filled with 255 nulls so the library has room to write. Left then
-        ' keeps only the returned length, and a negative length would make Left throw.
+        ' keeps only the returned length; a negative length is the library's error.
         iLen = getSerial(m_csPort, strVal, 255)
+        If iLen < 0 Then Return False
         strSN = Left(strVal, iLen)
 
         Return True
@@ -101,6 +102,7 @@ Public Class CPM_S500
         Dim strVal As String = New String(ControlChars.NullChar, 255)
         Dim iLen As Integer
         iLen = getModel(m_csPort, strVal, 255)
+        If iLen < 0 Then Return False
         strModel = Left(strVal, iLen)
         Return True
     End Function
@@ -108,6 +110,7 @@ Public Class CPM_S500
         Dim strVal As String = New String(ControlChars.NullChar, 255)
         Dim iLen As Integer
         iLen = getRevInfo(m_csPort, strVal, 255)
+        If iLen < 0 Then Return False
         strRev = Left(strVal, iLen)
         Return True
     End Function
@@ -116,6 +119,7 @@ Public Class CPM_S500
         Dim iLen As Integer
         ' Three arguments resolve to the native getLastError, not to this method.
         iLen = getLastError(m_csPort, strVal, 255)
+        If iLen < 0 Then Return False
         strError = Left(strVal, iLen)
         Return True
     End Function

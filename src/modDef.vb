@@ -31,8 +31,8 @@ Public Module modDef
 
     ''' <summary>
     ''' Opens the port, reads the serial number, and closes the port again. The count returned by
-    ''' getSerial is taken as the length of the serial number. Left throws if that count is
-    ''' negative.
+    ''' getSerial is taken as the length of the serial number; a negative count, the library's
+    ''' error, gives an empty serial number.
     ''' </summary>
     Public Function GetPMSN(ByVal strCom As String) As String
         Dim strSN As String = ""
@@ -44,7 +44,7 @@ Public Module modDef
         ' characters announced in iSize.
         str1 = New String(Chr(0), 255)
         iRet = getSerialEx(strCom, str1, 255)
-        strSN = Left(str1, iRet)
+        If iRet > 0 Then strSN = Left(str1, iRet)
 
         iRet = closeMonitor(strCom)
 

@@ -2,8 +2,9 @@
  * to be had here. It simulates the attached meters from the text file named by the environment
  * variable S500_METERS, one meter a line ('#' starts a comment):
  *     port serial power_dBm wavelength_nm model revision
- * Only the functions TelteZa calls are here. isLicensed always answers 0: the stand-in licenses
- * no meter. Built as libS500API_NEO.so, where Mono looks for "S500API_NEO.dll". */
+ * Only the functions TelteZa calls are here. A string query on a port with no meter returns -1,
+ * the driver's error count. isLicensed always answers 0: the stand-in licenses no meter.
+ * Built as libS500API_NEO.so, where Mono looks for "S500API_NEO.dll". */
 #include <stdio.h>
 #include <stdlib.h>
 #include <string.h>
@@ -66,7 +67,7 @@ int closeMonitor(const char *port) { return find(port) != NULL; }
 
 int getSerial(const char *port, char *sn, int size) {
     Meter *m = find(port);
-    return m ? put(m->serial, sn, size) : 0;
+    return m ? put(m->serial, sn, size) : -1;
 }
 
 double getPower(const char *port) {
@@ -99,12 +100,12 @@ int isLicensed(const char *port) {
 
 int getModel(const char *port, char *buf, int size) {
     Meter *m = find(port);
-    return m ? put(m->model, buf, size) : 0;
+    return m ? put(m->model, buf, size) : -1;
 }
 
 int getRevInfo(const char *port, char *buf, int size) {
     Meter *m = find(port);
-    return m ? put(m->rev, buf, size) : 0;
+    return m ? put(m->rev, buf, size) : -1;
 }
 
 int getLastError(const char *port, char *buf, int size) {

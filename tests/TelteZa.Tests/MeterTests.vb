@@ -107,6 +107,7 @@ Public Class MeterTests
 
         Dim empty As New CPM_S500("COM5")
         Assert.False(empty.Open())
+        Assert.False(empty.GetSN(sn))
         empty.getLastError(err)
         Assert.Equal("No S500 meter on COM5", err)
         Assert.Equal("", GetPMSN("COM5"))
