@@ -23,10 +23,11 @@ Partial Public Class FrmMain
         If nRet >= 0 Then tmp = ArrPMLst.Item(nRet)
 
 
-        ' An empty serial number frees the slot. Its wavelength list is cleared and the entry is
-        ' marked unused, but it stays in ArrPMLst.
+        ' An empty serial number frees the slot. Its wavelength list is cleared and the entry, if
+        ' there is one, is marked unused, but it stays in ArrPMLst.
         If sText = "" Then
             CbNew.Items.Clear()
+            If nRet < 0 Then Return
             tmp.isUse = False
             ArrPMLst.RemoveAt(nRet)
             ArrPMLst.Add(tmp)
