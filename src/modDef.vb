@@ -81,6 +81,7 @@ Public Module modDef
                     j += 1
                 End If
             Next
+            SKey.Close()
 
         Catch ex As Exception
             MsgBox(ex.Message)
