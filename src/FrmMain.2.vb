@@ -180,9 +180,8 @@ Partial Public Class FrmMain
             Next
             PictureBox2.Image = My.Resources.Resources.icon2
             g_RunPM = True
-            ' The loop touches the controls, so it is queued onto this form's thread and begins
-            ' once Load has returned.
-            Me.BeginInvoke(New TestStartRun(AddressOf Me.RunTestStart))
+            callBack = AddressOf Me.RunTestStart
+            ThreadPool.QueueUserWorkItem(callBack)
         Catch ex As Exception
             bRet = False
         End Try

@@ -13,10 +13,6 @@ Module Kit
         Environment.SetEnvironmentVariable("S500_METERS", file)
     End Sub
 
-    ''' <summary>
-    ''' Opens the main window. The sampling it begins at load runs its loop on this thread once
-    ''' messages are pumped, so a test lets it run through PollUntil, or stops it before a modal window.
-    ''' </summary>
     Function OpenMain(ParamArray meters() As String) As TelteZa.FrmMain
         UseMeters(meters)
         Dim f As New TelteZa.FrmMain()
@@ -51,19 +47,6 @@ Module Kit
             Threading.Thread.Sleep(20)
         Loop
         Return True
-    End Function
-
-    ''' <summary>Pumps while the window samples, until done holds or ms pass; then presses Stop.</summary>
-    Function PollUntil(ByVal f As TelteZa.FrmMain, ByVal done As Func(Of Boolean), Optional ByVal ms As Integer = 4000) As Boolean
-        Dim sw = Diagnostics.Stopwatch.StartNew()
-        Dim t As New Timer With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               If TelteZa.g_RunPM And (done() Or sw.ElapsedMilliseconds > ms) Then f.ButOpen.PerformClick()
-                           End Sub
-        t.Start()
-        PumpUntil(Function() Not TelteZa.g_RunPM, ms + 3000)
-        t.Dispose()
-        Return done()
     End Function
 
     Sub Pump(ByVal ms As Integer)

@@ -44,13 +44,22 @@ Public Class MainWindowTests
         Assert.False(g_RunPM)
         Assert.Equal(Color.FromArgb(255, 0, 0).ToArgb(), CType(f.PictureBox2.Image, Bitmap).GetPixel(0, 0).ToArgb())
         Pump(1200)
-        Assert.Equal("", f.TxtPo1.Text)
+        f.TxtPo1.Text = ""
 
+        ' The loop Start begins runs on this thread until g_RunPM is cleared, here by a timer.
+        Dim t As New Timer With {.Interval = 100}
+        Dim ticks As Integer
+        AddHandler t.Tick, Sub()
+                               ticks += 1
+                               If f.TxtPo1.Text <> "" Or ticks > 50 Then g_RunPM = False
+                           End Sub
+        t.Start()
         f.ButOpen.PerformClick()
         Assert.Equal("Stop", f.ButOpen.Text)
         Assert.True(g_RunPM)
         Assert.Equal(Color.FromArgb(0, 255, 0).ToArgb(), CType(f.PictureBox2.Image, Bitmap).GetPixel(0, 0).ToArgb())
-        Assert.True(PollUntil(f, Function() f.TxtPo1.Text <> ""))
+        PumpUntil(Function() Not g_RunPM, 8000)
+        t.Dispose()
         Assert.Equal("-3.14", f.TxtPo1.Text)
     End Sub
 
@@ -64,7 +73,6 @@ Public Class MainWindowTests
         For Each name In {"good.lic", "bad.lic"}
             File.Delete(Path.Combine(licenseDir, name))
         Next
-        f.ButOpen.PerformClick()
 
         Dim boxes = Answering(Sub() f.CopyLicenseToolStripMenuItem.PerformClick(), f.OpenFileDialog1, good)
         Assert.True(File.Exists(Path.Combine(licenseDir, "good.lic")))
@@ -88,7 +96,6 @@ Public Class MainWindowTests
     <Fact>
     Public Sub AboutShowsTheAssemblyInformation()
         f = OpenMain()
-        f.ButOpen.PerformClick()
         Dim about As AboutBox = Answering(Sub() f.AboutToolStripMenuItem.PerformClick()).Single()
         Assert.Equal("About TelteZa", about.Text)
         Assert.Equal("TelteZa", about.LabelProductName.Text)

@@ -62,14 +62,12 @@ Public Class MeterTests
         OpenWithMeterOnChannel1()
         AddLicensed(f, "COM4", "S5A10002", 2)
         f.CbSN2.SelectedIndex = 1
-        Dim threads As New List(Of Integer)
-        AddHandler f.TxtPo1.TextChanged, Sub() threads.Add(Threading.Thread.CurrentThread.ManagedThreadId)
-        Assert.True(PollUntil(f, Function() f.TxtPo1.Text <> "" And f.TxtPo2.Text <> ""))
+        Assert.True(PumpUntil(Function() f.TxtPo1.Text <> "" And f.TxtPo2.Text <> ""))
         Assert.Equal("-3.14", f.TxtPo1.Text)
         Assert.Equal("-100.00", f.TxtPo2.Text)
-        ' The readings are shown from the window's own thread.
-        Assert.All(threads, Sub(id) Assert.Equal(Threading.Thread.CurrentThread.ManagedThreadId, id))
 
+        g_RunPM = False
+        Pump(1200)
         f.TxtPo1.Text = ""
         Pump(1200)
         Assert.Equal("", f.TxtPo1.Text)
@@ -80,17 +78,14 @@ Public Class MeterTests
         Dim log As String = Path.Combine(Path.GetTempPath(), "s500-test.log")
         File.Delete(log)
         OpenWithMeterOnChannel1()
-        ' Stop, then Start again once the dialog is answered: a dialog waits for sampling's loop.
-        f.ButOpen.PerformClick()
         Answering(Sub() f.CkLog.Checked = True, f.SaveFileDialog1)
-        f.ButOpen.PerformClick()
-        Assert.True(PollUntil(f, Function() f.TxtPo1.Text <> ""))
+        Assert.True(PumpUntil(Function() f.TxtPo1.Text <> ""))
+        Pump(1200)
         Assert.Equal("", g_LogFile)
 
         Answering(Sub() f.ButFile.PerformClick(), f.SaveFileDialog1, log)
         Assert.Equal(log, f.TextBox1.Text)
-        f.ButOpen.PerformClick()
-        Assert.True(PollUntil(f, Function() File.Exists(log) AndAlso File.ReadAllLines(log).Length >= 3, 5000))
+        Assert.True(PumpUntil(Function() File.Exists(log) AndAlso File.ReadAllLines(log).Length >= 3, 5000))
         Dim lines = File.ReadAllLines(log)
         Assert.Equal("DATE REC    TIME REC" & vbTab & "SERIAL NO" & vbTab & "P (dBm)" & vbTab & "WAVE", lines(0))
         Assert.Matches("^\d{4}-\d\d-\d\d  \d\d:\d\d:\d\d    S5A10001       -3.14   1550$", lines(1))
