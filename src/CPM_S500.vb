@@ -53,12 +53,11 @@ Public Class CPM_S500
         Return True
     End Function
 
-    Function setWavelen(ByVal iniWaveLeng As Integer) As Boolean
-        Dim strVal As String = New String(ControlChars.NullChar, 255)
-        Dim iLen As Integer
-        iLen = setWavelength(m_csPort, iniWaveLeng)
+    Function setWavelen(ByVal iWaveLen As Integer) As Boolean
+        Dim iRes As Integer
+        iRes = setWavelength(m_csPort, iWaveLen)
         ' The native Integer is converted to Boolean, so any nonzero result becomes True.
-        Return iLen
+        Return iRes
     End Function
     Function GetWavelen() As Integer
         Dim bRes As Boolean = True

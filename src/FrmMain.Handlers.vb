@@ -4,17 +4,17 @@ Imports Microsoft.Win32
 Partial Public Class FrmMain
     Inherits System.Windows.Forms.Form
 
-    Private Sub CbSN1_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CbSN_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         ' The Tag of each serial-number combo carries its slot number, 1 to 24. Val turns a
-        ' non-numeric Tag into 0, for which GetCurrentCombox returns Nothing.
+        ' non-numeric Tag into 0, for which GetChannelControl returns Nothing.
         Dim iIndex As Integer = Val(sender.tag)
         ' These are the wavelengths offered in every slot. They must stay integer strings because
-        ' CbWL_Click passes the chosen text through CInt.
+        ' CbWL_SelectedIndexChanged passes the chosen text through CInt.
         Dim sWL() As String = {"1310", "1480", "1550"}
         '1:wavelen,2:SerialNo,3:Com
         Dim sText = CType(sender, ComboBox).Text
         ' Type 1 selects the wavelength combo of the same slot as the serial-number combo clicked.
-        Dim CbNew As ComboBox = GetCurrentCombox(iIndex, 1)
+        Dim cbxWL As ComboBox = GetChannelControl(iIndex, 1)
         Dim tmp As stPowerMonitor
         Dim nRet As Integer
         Dim nIndex As Integer
@@ -26,7 +26,7 @@ Partial Public Class FrmMain
         ' An empty serial number frees the slot. Its wavelength list is cleared and the entry, if
         ' there is one, is marked unused, but it stays in ArrPMLst.
         If sText = "" Then
-            CbNew.Items.Clear()
+            cbxWL.Items.Clear()
             If nRet < 0 Then Return
             tmp.isUse = False
             ArrPMLst.RemoveAt(nRet)
@@ -37,19 +37,19 @@ Partial Public Class FrmMain
 
             ' The list is filled only when empty, so repeated clicks do not add the three values
             ' again.
-            If CbNew.Items.Count = 0 Then
+            If cbxWL.Items.Count = 0 Then
                 For nIndex = 0 To UBound(sWL)
-                    CbNew.Items.Add(sWL(nIndex))
+                    cbxWL.Items.Add(sWL(nIndex))
                 Next
             End If
 
             '设置波长值
-            CbNew.Text = tmp.PMObj.GetWavelen()
+            cbxWL.Text = tmp.PMObj.GetWavelen()
             '更新结构
             tmp.isUse = True
             ' This is read back from the combo after setting it, so the stored string matches what
             ' the slot shows.
-            tmp.sWaveLen = CbNew.Text
+            tmp.sWaveLen = cbxWL.Text
             ' Write the modified copy back, since tmp is a copy of the list item.
             ArrPMLst.RemoveAt(nRet)
             ArrPMLst.Add(tmp)
@@ -60,10 +60,11 @@ Partial Public Class FrmMain
 
 
     ''' <summary>
-    ''' This is shared by the wavelength combos, and the slot comes from the Tag as in CbSN1_Click.
-    ''' The device is written only when the chosen text differs from the wavelength it reports.
+    ''' This is shared by the wavelength combos, and the slot comes from the Tag as in
+    ''' CbSN_SelectedIndexChanged. The device is written only when the chosen text differs from the
+    ''' wavelength it reports.
     ''' </summary>
-    Private Sub CbWL_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CbWL_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim iIndex As Integer = Val(sender.tag)
 
         Dim sText = CType(sender, ComboBox).Text
@@ -116,169 +117,169 @@ Partial Public Class FrmMain
     ''' serial-number combo. A tag outside 1 to 24 gives Nothing. The return type is Object because
     ''' the power control is a TextBox, and callers convert it to the type they asked for.
     ''' </summary>
-    Private Function GetCurrentCombox(ByVal nTag As Integer, ByVal nType As Integer) As System.Object
+    Private Function GetChannelControl(ByVal nTag As Integer, ByVal nType As Integer) As System.Object
 
-        Dim CbNew As Object = Nothing
+        Dim ctl As Object = Nothing
 
         If nType = 1 Then '1:wavelen
             Select Case nTag
                 Case 1
-                    CbNew = Me.CbWL1
+                    ctl = Me.CbWL1
                 Case 2
-                    CbNew = Me.CbWL2
+                    ctl = Me.CbWL2
                 Case 3
-                    CbNew = Me.CbWL3
+                    ctl = Me.CbWL3
                 Case 4
-                    CbNew = Me.CbWL4
+                    ctl = Me.CbWL4
                 Case 5
-                    CbNew = Me.CbWL5
+                    ctl = Me.CbWL5
                 Case 6
-                    CbNew = Me.CbWL6
+                    ctl = Me.CbWL6
                 Case 7
-                    CbNew = Me.CbWL7
+                    ctl = Me.CbWL7
                 Case 8
-                    CbNew = Me.CbWL8
+                    ctl = Me.CbWL8
                 Case 9
-                    CbNew = Me.CbWL9
+                    ctl = Me.CbWL9
                 Case 10
-                    CbNew = Me.CbWL10
+                    ctl = Me.CbWL10
                 Case 11
-                    CbNew = Me.CbWL11
+                    ctl = Me.CbWL11
                 Case 12
-                    CbNew = Me.CbWL12
+                    ctl = Me.CbWL12
                 Case 13
-                    CbNew = Me.CbWL13
+                    ctl = Me.CbWL13
                 Case 14
-                    CbNew = Me.CbWL14
+                    ctl = Me.CbWL14
                 Case 15
-                    CbNew = Me.CbWL15
+                    ctl = Me.CbWL15
                 Case 16
-                    CbNew = Me.CbWL16
+                    ctl = Me.CbWL16
                 Case 17
-                    CbNew = Me.CbWL17
+                    ctl = Me.CbWL17
                 Case 18
-                    CbNew = Me.CbWL18
+                    ctl = Me.CbWL18
                 Case 19
-                    CbNew = Me.CbWL19
+                    ctl = Me.CbWL19
                 Case 20
-                    CbNew = Me.CbWL20
+                    ctl = Me.CbWL20
                 Case 21
-                    CbNew = Me.CbWL21
+                    ctl = Me.CbWL21
                 Case 22
-                    CbNew = Me.CbWL22
+                    ctl = Me.CbWL22
                 Case 23
-                    CbNew = Me.CbWL23
+                    ctl = Me.CbWL23
                 Case 24
-                    CbNew = Me.CbWL24
+                    ctl = Me.CbWL24
                 Case Else
             End Select
         ElseIf nType = 2 Then '2:Power
             Select Case nTag
                 Case 1
-                    CbNew = Me.TxtPo1
+                    ctl = Me.TxtPo1
                 Case 2
-                    CbNew = Me.TxtPo2
+                    ctl = Me.TxtPo2
                 Case 3
-                    CbNew = Me.TxtPo3
+                    ctl = Me.TxtPo3
                 Case 4
-                    CbNew = Me.TxtPo4
+                    ctl = Me.TxtPo4
                 Case 5
-                    CbNew = Me.TxtPo5
+                    ctl = Me.TxtPo5
                 Case 6
-                    CbNew = Me.TxtPo6
+                    ctl = Me.TxtPo6
                 Case 7
-                    CbNew = Me.TxtPo7
+                    ctl = Me.TxtPo7
                 Case 8
-                    CbNew = Me.TxtPo8
+                    ctl = Me.TxtPo8
                 Case 9
-                    CbNew = Me.TxtPo9
+                    ctl = Me.TxtPo9
                 Case 10
-                    CbNew = Me.TxtPo10
+                    ctl = Me.TxtPo10
                 Case 11
-                    CbNew = Me.TxtPo11
+                    ctl = Me.TxtPo11
                 Case 12
-                    CbNew = Me.TxtPo12
+                    ctl = Me.TxtPo12
                 Case 13
-                    CbNew = Me.TxtPo13
+                    ctl = Me.TxtPo13
                 Case 14
-                    CbNew = Me.TxtPo14
+                    ctl = Me.TxtPo14
                 Case 15
-                    CbNew = Me.TxtPo15
+                    ctl = Me.TxtPo15
                 Case 16
-                    CbNew = Me.TxtPo16
+                    ctl = Me.TxtPo16
                 Case 17
-                    CbNew = Me.TxtPo17
+                    ctl = Me.TxtPo17
                 Case 18
-                    CbNew = Me.TxtPo18
+                    ctl = Me.TxtPo18
                 Case 19
-                    CbNew = Me.TxtPo19
+                    ctl = Me.TxtPo19
                 Case 20
-                    CbNew = Me.TxtPo20
+                    ctl = Me.TxtPo20
                 Case 21
-                    CbNew = Me.TxtPo21
+                    ctl = Me.TxtPo21
                 Case 22
-                    CbNew = Me.TxtPo22
+                    ctl = Me.TxtPo22
                 Case 23
-                    CbNew = Me.TxtPo23
+                    ctl = Me.TxtPo23
                 Case 24
-                    CbNew = Me.TxtPo24
+                    ctl = Me.TxtPo24
                 Case Else
             End Select
         Else '3:SN
             Select Case nTag
                 Case 1
-                    CbNew = Me.CbSN1
+                    ctl = Me.CbSN1
                 Case 2
-                    CbNew = Me.CbSN2
+                    ctl = Me.CbSN2
                 Case 3
-                    CbNew = Me.CbSN3
+                    ctl = Me.CbSN3
                 Case 4
-                    CbNew = Me.CbSN4
+                    ctl = Me.CbSN4
                 Case 5
-                    CbNew = Me.CbSN5
+                    ctl = Me.CbSN5
                 Case 6
-                    CbNew = Me.CbSN6
+                    ctl = Me.CbSN6
                 Case 7
-                    CbNew = Me.CbSN7
+                    ctl = Me.CbSN7
                 Case 8
-                    CbNew = Me.CbSN8
+                    ctl = Me.CbSN8
                 Case 9
-                    CbNew = Me.CbSN9
+                    ctl = Me.CbSN9
                 Case 10
-                    CbNew = Me.CbSN10
+                    ctl = Me.CbSN10
                 Case 11
-                    CbNew = Me.CbSN11
+                    ctl = Me.CbSN11
                 Case 12
-                    CbNew = Me.CbSN12
+                    ctl = Me.CbSN12
                 Case 13
-                    CbNew = Me.CbSN13
+                    ctl = Me.CbSN13
                 Case 14
-                    CbNew = Me.CbSN14
+                    ctl = Me.CbSN14
                 Case 15
-                    CbNew = Me.CbSN15
+                    ctl = Me.CbSN15
                 Case 16
-                    CbNew = Me.CbSN16
+                    ctl = Me.CbSN16
                 Case 17
-                    CbNew = Me.CbSN17
+                    ctl = Me.CbSN17
                 Case 18
-                    CbNew = Me.CbSN18
+                    ctl = Me.CbSN18
                 Case 19
-                    CbNew = Me.CbSN19
+                    ctl = Me.CbSN19
                 Case 20
-                    CbNew = Me.CbSN20
+                    ctl = Me.CbSN20
                 Case 21
-                    CbNew = Me.CbSN21
+                    ctl = Me.CbSN21
                 Case 22
-                    CbNew = Me.CbSN22
+                    ctl = Me.CbSN22
                 Case 23
-                    CbNew = Me.CbSN23
+                    ctl = Me.CbSN23
                 Case 24
-                    CbNew = Me.CbSN24
+                    ctl = Me.CbSN24
                 Case Else
             End Select
         End If
 
-        Return CbNew
+        Return ctl
 
     End Function
 
@@ -360,7 +361,6 @@ Partial Public Class FrmMain
             Dim dstFile As String
             Dim orgFile As String = ""
             Dim fileName As String
-            Dim filter As String
 
             With OpenFileDialog1
                 .Title = "Select License files to import"
@@ -374,7 +374,7 @@ Partial Public Class FrmMain
                     orgFile = .FileName
                     ' SafeFileName is the name without its folder and becomes the destination file
                     ' name.
-                    filter = .SafeFileName
+                    fileName = .SafeFileName
                 End If
             End With
 
@@ -383,9 +383,9 @@ Partial Public Class FrmMain
                 ' On False, CheckLicenseList has already shown its own error box, so nothing more
                 ' is reported here.
                 If CheckLicenseList(orgFile) = True Then
-                    dstFile = g_LicenseFilePath & "\" & filter
+                    dstFile = g_LicenseFilePath & "\" & fileName
                     System.IO.File.Copy(orgFile, dstFile, True)
-                    MsgBox("License file(" & filter & ") has been imported(to " & g_LicenseFilePath & ") . To get Licenses available, please restart the software.")
+                    MsgBox("License file(" & fileName & ") has been imported(to " & g_LicenseFilePath & ") . To get Licenses available, please restart the software.")
                 End If
             End If
 

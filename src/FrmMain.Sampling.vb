@@ -47,7 +47,7 @@ Partial Public Class FrmMain
 
     Private Function iniLoad() As Boolean
         Dim bRet As Boolean = True
-        Dim SerialNo() As String = Nothing
+        Dim ComPorts() As String = Nothing
         Dim nTag As Integer
         Dim PowerMonitor As New stPowerMonitor
         Dim cbxSN As ComboBox
@@ -62,19 +62,19 @@ Partial Public Class FrmMain
 
         Thread.Sleep(1500)
 
-        CommSerial(SerialNo)
-        If Not IsNothing(SerialNo) Then
-            For i = 0 To SerialNo.GetUpperBound(0)
+        CommSerial(ComPorts)
+        If Not IsNothing(ComPorts) Then
+            For i = 0 To ComPorts.GetUpperBound(0)
 
                 SplashScreen1.ApplicationTitle.Text = "Scanning S500 Devices, Please Wait..."
                 Application.DoEvents()
 
                 ' An empty serial skips the port entirely: it gets no meter object, no grid row
                 ' and no channel.
-                SN = GetPMSN(SerialNo(i))
+                SN = GetPMSN(ComPorts(i))
                 If (SN <> "") Then
-                    PowerMonitor.PMObj = New CPM_S500(SerialNo(i))
-                    PowerMonitor.sCom = SerialNo(i)
+                    PowerMonitor.PMObj = New CPM_S500(ComPorts(i))
+                    PowerMonitor.sCom = ComPorts(i)
                     PowerMonitor.sSerialNo = SN
                     PowerMonitor.PMObj.setLicenseFilePath(g_LicenseFilePath)
                     PowerMonitor.isLicense = PowerMonitor.PMObj.isLicensed()
@@ -89,7 +89,7 @@ Partial Public Class FrmMain
                         ArrPMLst.Add(PowerMonitor)
                         ' If no combo box exists for this tag, the meter is still in ArrPMLst but
                         ' has no selector.
-                        cbxSN = GetCurrentCombox(nTag, 0)
+                        cbxSN = GetChannelControl(nTag, 0)
                         If Not IsNothing(cbxSN) Then
                             ' The blank first item lets a channel be left with no meter chosen.
                             cbxSN.Items.Add("")
@@ -169,13 +169,13 @@ Partial Public Class FrmMain
         Try
             ' Channels 1 to 24; any index without controls returns Nothing and gets no handler.
             For i = 1 To 24
-                cbxSN = GetCurrentCombox(i, 0)
+                cbxSN = GetChannelControl(i, 0)
                 If Not IsNothing(cbxSN) Then
-                    AddHandler cbxSN.SelectedIndexChanged, AddressOf CbSN1_Click
+                    AddHandler cbxSN.SelectedIndexChanged, AddressOf CbSN_SelectedIndexChanged
                 End If
-                cbxWL = GetCurrentCombox(i, 1)
+                cbxWL = GetChannelControl(i, 1)
                 If Not IsNothing(cbxWL) Then
-                    AddHandler cbxWL.SelectedIndexChanged, AddressOf CbWL_Click
+                    AddHandler cbxWL.SelectedIndexChanged, AddressOf CbWL_SelectedIndexChanged
                 End If
             Next
             PictureBox2.Image = My.Resources.Resources.icon2
@@ -208,7 +208,7 @@ Partial Public Class FrmMain
         Dim i As Integer
         Dim pow As Single
         Dim stPower As New stPowerMonitor
-        Dim cbxPow As TextBox
+        Dim txtPow As TextBox
 
         Do While (g_RunPM)
 
@@ -220,8 +220,8 @@ Partial Public Class FrmMain
                     bRet = stPower.PMObj.GetPow(pow)
 
                     ' Kind 2 gives the power text box for the meter's channel number.
-                    cbxPow = GetCurrentCombox(stPower.nTag, 2)
-                    cbxPow.Text = FormatNumber(pow, 2)
+                    txtPow = GetChannelControl(stPower.nTag, 2)
+                    txtPow.Text = FormatNumber(pow, 2)
                     If CkLog.CheckState = CheckState.Checked Then
                         ' The logged value is the same two-decimal rounding shown on screen, so
                         ' -3.14159 dBm is logged as -3.14.
@@ -239,7 +239,7 @@ Partial Public Class FrmMain
 
     End Sub
 
-    Private Function SaveLogFile(ByVal sSN As String, ByVal fPo As Single, ByVal nWaveLeng As String) As Boolean
+    Private Function SaveLogFile(ByVal sSN As String, ByVal fPo As Single, ByVal sWaveLen As String) As Boolean
         Dim bRet As Boolean = True
         Dim str As String = ""
         Dim strTitle As String
@@ -261,7 +261,7 @@ Partial Public Class FrmMain
             End If
 
             ' Fields are separated by runs of spaces, while the header uses tabs.
-            str = dTime.ToString("yyyy-MM-dd") & "  " & dTime.ToString("HH:mm:ss") & "    " & sSN & "       " & fPo & "   " & nWaveLeng
+            str = dTime.ToString("yyyy-MM-dd") & "  " & dTime.ToString("HH:mm:ss") & "    " & sSN & "       " & fPo & "   " & sWaveLen
             SW.WriteLine(str)
 
         Catch ex As Exception

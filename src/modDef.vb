@@ -39,12 +39,12 @@ Public Module modDef
         Dim iRet As Integer
         iRet = openMonitor(strCom)
 
-        Dim str1 As String
+        Dim strVal As String
         ' Declare passes a ByVal String as a writable buffer, so it is pre-sized to the 255
         ' characters announced in iSize.
-        str1 = New String(Chr(0), 255)
-        iRet = getSerialEx(strCom, str1, 255)
-        If iRet > 0 Then strSN = Left(str1, iRet)
+        strVal = New String(Chr(0), 255)
+        iRet = getSerialEx(strCom, strVal, 255)
+        If iRet > 0 Then strSN = Left(strVal, iRet)
 
         iRet = closeMonitor(strCom)
 
@@ -53,14 +53,14 @@ Public Module modDef
     End Function
 
     ''' <summary>
-    ''' Collects the port names stored under SERIALCOMM whose value name contains "USB". bData is
+    ''' Collects the port names stored under SERIALCOMM whose value name contains "USB". ComLst is
     ''' grown one element per match, and it is left as passed in when nothing matches. If the key is
     ''' missing, OpenSubKey returns Nothing and the resulting exception is shown in a message box.
     ''' </summary>
-    Public Sub CommSerial(ByRef bData() As String)
+    Public Sub CommSerial(ByRef ComLst() As String)
 
         Dim rData(0 To 256) As Byte
-        Dim sData As String
+        Dim sCom As String
         Dim bBUff(0 To 599) As Byte
         Dim j As Integer = 0
         Try
@@ -73,11 +73,11 @@ Public Module modDef
             Dim CurAllValue() As String = SKey.GetValueNames()
 
             For Each ValName As String In CurAllValue
-                sData = SKey.GetValue(ValName)
+                sCom = SKey.GetValue(ValName)
 
                 If InStr(ValName, "USB") > 0 Then
-                    ReDim Preserve bData(0 To j)
-                    bData(j) = sData.ToString
+                    ReDim Preserve ComLst(0 To j)
+                    ComLst(j) = sCom.ToString
                     j += 1
                 End If
             Next
