@@ -47,9 +47,8 @@ Public Class CPM_S500
 
     End Function
     Function Close() As Boolean
-        Dim piRes As Integer
         ' The native result is ignored, so Close always reports True.
-        piRes = closeMonitor(m_csPort)
+        closeMonitor(m_csPort)
         Return True
     End Function
 
@@ -60,10 +59,7 @@ Public Class CPM_S500
         Return iRes
     End Function
     Function GetWavelen() As Integer
-        Dim bRes As Boolean = True
-        Dim iWavelen As Integer
-        iWavelen = getWavelength(m_csPort)
-        Return iWavelen
+        Return getWavelength(m_csPort)
     End Function
 
     '根据源代码 

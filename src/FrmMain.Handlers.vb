@@ -74,13 +74,12 @@ Partial Public Class FrmMain
 
         nRet = SearchPmLst(iIndex)
         If nRet >= 0 Then
-            Dim b As Boolean
             tmp = ArrPMLst.Item(nRet)
             sCurWl = CStr(tmp.PMObj.GetWavelen())
             If Not sCurWl = sText Then
                 ' CInt throws on text that is not a number, so the combo text must be one of the
                 ' integer wavelengths.
-                b = tmp.PMObj.setWavelen(CInt(sText))
+                tmp.PMObj.setWavelen(CInt(sText))
                 tmp.sWaveLen = sText
                 ArrPMLst.RemoveAt(nRet)
                 ArrPMLst.Add(tmp)
@@ -334,13 +333,8 @@ Partial Public Class FrmMain
     Private Function CreateDir(ByVal strPath As String) As Boolean
 
         Try
-            Dim blnRet As Boolean
-
-            blnRet = Directory.Exists(strPath)
-            If blnRet = False Then
-                Dim dirRet As DirectoryInfo
-
-                dirRet = Directory.CreateDirectory(strPath)
+            If Not Directory.Exists(strPath) Then
+                Directory.CreateDirectory(strPath)
             End If
         Catch ex As Exception
             Return False

@@ -19,8 +19,7 @@ Partial Public Class FrmMain
         ' pointed at this path in iniLoad.
         CreateDir(g_LicenseFilePath)
         SetDataViewHead()
-        Dim bRet As Boolean
-        bRet = iniLoad()
+        iniLoad()
 
 
     End Sub
@@ -145,7 +144,7 @@ Partial Public Class FrmMain
         count = ViewSet.RowCount
         col = 0
         ' count - 1 is the row added just above.
-        ViewSet(col, count - 1).Value = sSn.ToString
+        ViewSet(col, count - 1).Value = sSn
         col = 1
         If bLic Then
             strStatus = "Licensed"
@@ -204,7 +203,6 @@ Partial Public Class FrmMain
 
     Private Sub RunTestStart()
 
-        Dim bRet As Boolean
         Dim i As Integer
         Dim pow As Single
         Dim stPower As New stPowerMonitor
@@ -217,7 +215,7 @@ Partial Public Class FrmMain
                 ' something sets its flag.
                 If CType(ArrPMLst(i), stPowerMonitor).isUse Then
                     stPower = ArrPMLst(i)
-                    bRet = stPower.PMObj.GetPow(pow)
+                    stPower.PMObj.GetPow(pow)
 
                     ' Kind 2 gives the power text box for the meter's channel number.
                     txtPow = GetChannelControl(stPower.nTag, 2)
@@ -225,7 +223,7 @@ Partial Public Class FrmMain
                     If CkLog.CheckState = CheckState.Checked Then
                         ' The logged value is the same two-decimal rounding shown on screen, so
                         ' -3.14159 dBm is logged as -3.14.
-                        bRet = SaveLogFile(stPower.sSerialNo, CSng(FormatNumber(pow, 2)), stPower.sWaveLen)
+                        SaveLogFile(stPower.sSerialNo, CSng(FormatNumber(pow, 2)), stPower.sWaveLen)
                     End If
 
                 End If

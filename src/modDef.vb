@@ -59,9 +59,7 @@ Public Module modDef
     ''' </summary>
     Public Sub CommSerial(ByRef ComLst() As String)
 
-        Dim rData(0 To 256) As Byte
         Dim sCom As String
-        Dim bBUff(0 To 599) As Byte
         Dim j As Integer = 0
         Try
             Dim RKey As RegistryKey
@@ -77,7 +75,7 @@ Public Module modDef
 
                 If InStr(ValName, "USB") > 0 Then
                     ReDim Preserve ComLst(0 To j)
-                    ComLst(j) = sCom.ToString
+                    ComLst(j) = sCom
                     j += 1
                 End If
             Next
